@@ -444,15 +444,16 @@ Public Class Copy
 
     ''' <summary>
     ''' The three assistant buttons share one spot and only one is visible at a time: Show, then
-    ''' Alt, then Close, then back to Show. Modus records the step as 0, 1 or 2.
+    ''' Alt, then Close, then back to Show. Modus records the step as 0, 1 or 2, set before Show,
+    ''' since the assistant's Load places itself by it.
     ''' </summary>
     Private Sub ButtonAssistant_Click(sender As Object, e As EventArgs) Handles ButtonAssistant.Click
+        Modus = 1
         Copy___Assist.Show()
         ButtonAssistant.Visible = False
         ButtonAssistant.Enabled = False
         ButtonCtrlAssistant.Visible = True
         ButtonCtrlAssistant.Enabled = True
-        Modus = 1
     End Sub
 
     Private Sub ButtonCtrlAssistant_Click(sender As Object, e As EventArgs) Handles ButtonCtrlAssistant.Click
@@ -461,8 +462,8 @@ Public Class Copy
         ButtonCloseAssistant.Visible = True
         ButtonCloseAssistant.Enabled = True
         Copy___Assist.Close()
-        Copy___Assist.Show()
         Modus = 2
+        Copy___Assist.Show()
     End Sub
 
     Private Sub ButtonCloseAssistant_Click(sender As Object, e As EventArgs) Handles ButtonCloseAssistant.Click
