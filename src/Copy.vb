@@ -279,7 +279,7 @@ Public Class Copy
             g.DrawImageUnscaled(image, Point.Empty)
             g.Dispose()
 
-            bitamp.Save(filename, Imaging.ImageFormat.Png)
+            bitamp.Save(filePath, Imaging.ImageFormat.Png)
             bitamp.Dispose()
         Catch ex As Exception
             MsgBox("Error on image export! Error 209!")
