@@ -7,9 +7,12 @@
 Public Class Program
     Implements IDisposable
 
-    Private Shared ReadOnly tray As Process = Process.Start("trayer", "--edge top --align left --widthtype pixel --width 200 --height 24")
     Private ReadOnly ui As Thread
     Private ReadOnly main As Form
+
+    Shared Sub New()
+        Process.Start("trayer", "--edge top --align left --widthtype pixel --width 200 --height 24")
+    End Sub
 
     Public Sub New()
         ui = New Thread(Sub() My.MyApplication.Main(New String() {}))
