@@ -66,7 +66,9 @@ Public Class Editor
         RichTextBoxEditor.Redo()
     End Sub
     Private Sub ButtonCopy_Click(sender As Object, e As EventArgs) Handles ButtonCopy.Click
-        My.Computer.Clipboard.SetText(RichTextBoxEditor.Text)
+        If RichTextBoxEditor.Text <> "" Then
+            My.Computer.Clipboard.SetText(RichTextBoxEditor.Text)
+        End If
     End Sub
 
     Private Sub ButtonPaste_Click(sender As Object, e As EventArgs) Handles ButtonPaste.Click

@@ -52,6 +52,12 @@ Public Class EditorTests
         Using p As New Program()
             p.Run(Sub() My.Forms.Copy.TextBox5.Text = "")
             OpenSlot(p, Function() My.Forms.Copy.TextBox5)
+            ' Copy with nothing in the editor leaves the clipboard as it was.
+            p.Run(Sub()
+                      Clipboard.SetText("before")
+                      My.Forms.Editor.ButtonCopy.PerformClick()
+                  End Sub)
+            Assert.Equal("before", p.Run(Function() Clipboard.GetText()))
             Program.Xdo("mousemove " & p.At(Function() My.Forms.Editor.RichTextBoxEditor, 30, 30) & " click 1 type typed")
             Program.WaitFor(Function() p.Run(Function() My.Forms.Copy.TextBox5.Text = "typed"))
             p.Run(Sub() My.Forms.Editor.ButtonUndo.PerformClick())
