@@ -518,7 +518,7 @@ Public Class Copy
                 ' A value under the HKEY_LOCAL_MACHINE Run key starts the program at logon for
                 ' every user. Writing there needs administrator rights; without them SetValue
                 ' throws and the catch shows the message.
-                My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows\CurrentVersion\Run", "copy++", My.Computer.FileSystem.CurrentDirectory & "\Copy++.exe")
+                My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows\CurrentVersion\Run", "copy++", My.Application.Info.DirectoryPath & "\Copy++.exe")
                 MsgBox("Autorun has been enabled!", MsgBoxStyle.Information)
             Catch ex As Exception
                 MsgBox("Run copy++ as administrator!", MsgBoxStyle.Information)

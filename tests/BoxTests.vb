@@ -40,8 +40,11 @@ Public Class BoxTests
     <Fact>
     Public Sub AutorunWritesTheRunValueOrAsksForAdministratorRights()
         Const run As String = "HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows\CurrentVersion\Run"
+        Dim start As String = Environment.CurrentDirectory
         Using p As New Program()
-            For Each answer In {("y", "enabled", Environment.CurrentDirectory & "\Copy++.exe"), ("n", "disabled", "")}
+            ' Started from another folder, the value still names the program's own folder.
+            Environment.CurrentDirectory = Path.GetTempPath()
+            For Each answer In {("y", "enabled", Path.GetDirectoryName(GetType(Copy).Assembly.Location) & "\Copy++.exe"), ("n", "disabled", "")}
                 p.Post(Sub() My.Forms.Copy.ButtonAutorun.PerformClick())
                 Assert.Equal("Yes to enable autorun | No to disable autorun", p.Box(answer.Item1))
                 Dim said As String = p.Box("Return")
@@ -49,6 +52,7 @@ Public Class BoxTests
                 Assert.Equal("Autorun has been " & answer.Item2 & "!", said)
                 Assert.Equal(answer.Item3, Microsoft.Win32.Registry.GetValue(run, "copy++", Nothing))
             Next
+            Environment.CurrentDirectory = start
         End Using
     End Sub
 End Class
