@@ -347,8 +347,10 @@ Public Class Copy
             ButtonClearAll.Enabled = True
             RestoreTime = 15
             ' Reset returns every user setting to its default, not just the slots, so SaveOn and
-            ' the editor position are reset too. After this the undo has nothing to read.
+            ' the editor position are reset too, and the button shows SaveOn's default OFF. After
+            ' this the undo has nothing to read.
             My.Settings.Reset()
+            ButtonSave.Text = "Save on exit OFF"
             TimerRestoreClear.Stop()
         End If
     End Sub
@@ -687,7 +689,7 @@ Public Class Copy
 
     ''' <summary>
     ''' FilterIndex is 1-based: 1 saves JPEG, 2 saves BMP, and anything else saves PNG. Any
-    ''' exception while saving also lands in the catch and shows the same message.
+    ''' exception while saving also lands in the catch and shows its own message.
     ''' </summary>
     Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click
         Try
@@ -710,7 +712,7 @@ Public Class Copy
                 dlg.Dispose()
             End If
         Catch ex As Exception
-            MsgBox("No image detected!", MsgBoxStyle.Information)
+            MsgBox(ex.Message, MsgBoxStyle.Information)
         End Try
     End Sub
 
@@ -735,7 +737,7 @@ Public Class Copy
                 dlg.Dispose()
             End If
         Catch ex As Exception
-            MsgBox("No image detected!", MsgBoxStyle.Information)
+            MsgBox(ex.Message, MsgBoxStyle.Information)
         End Try
     End Sub
 
@@ -760,7 +762,7 @@ Public Class Copy
                 dlg.Dispose()
             End If
         Catch ex As Exception
-            MsgBox("No image detected!", MsgBoxStyle.Information)
+            MsgBox(ex.Message, MsgBoxStyle.Information)
         End Try
     End Sub
 
@@ -785,7 +787,7 @@ Public Class Copy
                 dlg.Dispose()
             End If
         Catch ex As Exception
-            MsgBox("No image detected!", MsgBoxStyle.Information)
+            MsgBox(ex.Message, MsgBoxStyle.Information)
         End Try
     End Sub
 
@@ -810,7 +812,7 @@ Public Class Copy
                 dlg.Dispose()
             End If
         Catch ex As Exception
-            MsgBox("No image detected!", MsgBoxStyle.Information)
+            MsgBox(ex.Message, MsgBoxStyle.Information)
         End Try
     End Sub
 
@@ -835,7 +837,7 @@ Public Class Copy
                 dlg.Dispose()
             End If
         Catch ex As Exception
-            MsgBox("No image detected!", MsgBoxStyle.Information)
+            MsgBox(ex.Message, MsgBoxStyle.Information)
         End Try
     End Sub
 
