@@ -58,7 +58,7 @@ Public Class Editor
 
     End Sub
 
-    Private Sub ButtonAutorun_Click(sender As Object, e As EventArgs) Handles ButtonUndo.Click
+    Private Sub ButtonUndo_Click(sender As Object, e As EventArgs) Handles ButtonUndo.Click
         RichTextBoxEditor.Undo()
     End Sub
 
