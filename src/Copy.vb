@@ -14,10 +14,10 @@ Public Class Copy
     Dim TopVal As Short = 0
     Private Declare Function GetAsyncKeyState Lib "user32" (ByVal vKey As Integer) As Short
     ''' <summary>
-    ''' TimerCheckInput runs at a 1 ms interval from Form1_Load on and is never stopped, so this
+    ''' TimerCheckInput runs at a 1 ms interval from Copy_Load on and is never stopped, so this
     ''' handler is the hotkey loop for the whole run.
     ''' </summary>
-    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles TimerCheckInput.Tick
+    Private Sub TimerCheckInput_Tick(sender As Object, e As EventArgs) Handles TimerCheckInput.Tick
 
 
         ' Control Clipboard Read
@@ -194,7 +194,7 @@ Public Class Copy
         End If
     End Sub
 
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Copy_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         If My.Settings.SaveOn = True Then
             ButtonSave.Text = "Save on exit ON"
             ' Settings key Copy0 belongs to TextBox10, the slot for the 0 key.
@@ -251,7 +251,7 @@ Public Class Copy
 
     ''' <summary>
     ''' Slot texts are written and saved on every close, whatever SaveOn says. SaveOn only decides
-    ''' whether Form1_Load reads them back. Pictures are never persisted.
+    ''' whether Copy_Load reads them back. Pictures are never persisted.
     ''' </summary>
     Private Sub Copy_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
         My.Settings.Copy0 = TextBox10.Text
@@ -842,7 +842,7 @@ Public Class Copy
     End Sub
 
     ''' <summary>
-    ''' Runs once. Hiding from Form1_Load would not stick, since the form is shown after Load
+    ''' Runs once. Hiding from Copy_Load would not stick, since the form is shown after Load
     ''' returns.
     ''' </summary>
     Private Sub TimerHideOnLoad_Tick(sender As Object, e As EventArgs) Handles TimerHideOnLoad.Tick
