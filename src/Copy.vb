@@ -274,13 +274,13 @@ Public Class Copy
     Public Sub SaveImageCopy(ByVal filename As String, ByVal image As Image)
         Try
             Dim filePath As String = Path.Combine(My.Application.Info.DirectoryPath, filename + ".png")
-            Dim bitamp As Bitmap = New Bitmap(image.Width, image.Height)
-            Dim g As Graphics = Graphics.FromImage(bitamp)
+            Dim bitmap As Bitmap = New Bitmap(image.Width, image.Height)
+            Dim g As Graphics = Graphics.FromImage(bitmap)
             g.DrawImageUnscaled(image, Point.Empty)
             g.Dispose()
 
-            bitamp.Save(filePath, Imaging.ImageFormat.Png)
-            bitamp.Dispose()
+            bitmap.Save(filePath, Imaging.ImageFormat.Png)
+            bitmap.Dispose()
         Catch ex As Exception
             MsgBox("Error on image export! Error 209!")
         End Try
@@ -336,7 +336,7 @@ Public Class Copy
         If RestoreTime >= 0 Then
             ButtonRestoreClear.Visible = True
             ButtonRestoreClear.Enabled = True
-            ButtonRestoreClear.Text = "Restore " & CInt(RestoreTime)
+            ButtonRestoreClear.Text = "Restore " & RestoreTime
             ButtonClearAll.Visible = False
             ButtonClearAll.Enabled = False
             RestoreTime -= 1
