@@ -21,7 +21,7 @@ Public Class Copy
 
 
         ' Control Clipboard Read
-        If My.Computer.Keyboard.CtrlKeyDown And GetAsyncKeyState(49) And Not My.Computer.Keyboard.ShiftKeyDown Then
+        If My.Computer.Keyboard.CtrlKeyDown And GetAsyncKeyState(Keys.D1) And Not My.Computer.Keyboard.ShiftKeyDown Then
             ' An image on the clipboard goes to the picture slot and leaves the text slot as it
             ' was. Only slots 1 to 6 have pictures.
             If Clipboard.ContainsImage() = True Then
@@ -32,7 +32,7 @@ Public Class Copy
                 Copy___Assist.TextBox1.Text = My.Computer.Clipboard.GetText()
             End If
         End If
-        If My.Computer.Keyboard.CtrlKeyDown And GetAsyncKeyState(50) And Not My.Computer.Keyboard.ShiftKeyDown Then
+        If My.Computer.Keyboard.CtrlKeyDown And GetAsyncKeyState(Keys.D2) And Not My.Computer.Keyboard.ShiftKeyDown Then
             If Clipboard.ContainsImage() = True Then
                 PictureBox2.Image = My.Computer.Clipboard.GetImage()
                 Copy___Assist.PictureBox2.Image = My.Computer.Clipboard.GetImage()
@@ -41,7 +41,7 @@ Public Class Copy
                 Copy___Assist.TextBox2.Text = My.Computer.Clipboard.GetText()
             End If
         End If
-        If My.Computer.Keyboard.CtrlKeyDown And GetAsyncKeyState(51) And Not My.Computer.Keyboard.ShiftKeyDown Then
+        If My.Computer.Keyboard.CtrlKeyDown And GetAsyncKeyState(Keys.D3) And Not My.Computer.Keyboard.ShiftKeyDown Then
             If Clipboard.ContainsImage() = True Then
                 PictureBox3.Image = My.Computer.Clipboard.GetImage()
                 Copy___Assist.PictureBox3.Image = My.Computer.Clipboard.GetImage()
@@ -50,7 +50,7 @@ Public Class Copy
                 Copy___Assist.TextBox3.Text = My.Computer.Clipboard.GetText()
             End If
         End If
-        If My.Computer.Keyboard.CtrlKeyDown And GetAsyncKeyState(52) And Not My.Computer.Keyboard.ShiftKeyDown Then
+        If My.Computer.Keyboard.CtrlKeyDown And GetAsyncKeyState(Keys.D4) And Not My.Computer.Keyboard.ShiftKeyDown Then
             If Clipboard.ContainsImage() = True Then
                 PictureBox4.Image = My.Computer.Clipboard.GetImage()
                 Copy___Assist.PictureBox4.Image = My.Computer.Clipboard.GetImage()
@@ -59,7 +59,7 @@ Public Class Copy
                 Copy___Assist.TextBox4.Text = My.Computer.Clipboard.GetText()
             End If
         End If
-        If My.Computer.Keyboard.CtrlKeyDown And GetAsyncKeyState(53) And Not My.Computer.Keyboard.ShiftKeyDown Then
+        If My.Computer.Keyboard.CtrlKeyDown And GetAsyncKeyState(Keys.D5) And Not My.Computer.Keyboard.ShiftKeyDown Then
             If Clipboard.ContainsImage() = True Then
                 PictureBox5.Image = My.Computer.Clipboard.GetImage()
                 Copy___Assist.PictureBox5.Image = My.Computer.Clipboard.GetImage()
@@ -68,7 +68,7 @@ Public Class Copy
                 Copy___Assist.TextBox5.Text = My.Computer.Clipboard.GetText()
             End If
         End If
-        If My.Computer.Keyboard.CtrlKeyDown And GetAsyncKeyState(54) And Not My.Computer.Keyboard.ShiftKeyDown Then
+        If My.Computer.Keyboard.CtrlKeyDown And GetAsyncKeyState(Keys.D6) And Not My.Computer.Keyboard.ShiftKeyDown Then
             If Clipboard.ContainsImage() = True Then
                 PictureBox6.Image = My.Computer.Clipboard.GetImage()
                 Copy___Assist.PictureBox6.Image = My.Computer.Clipboard.GetImage()
@@ -77,27 +77,27 @@ Public Class Copy
                 Copy___Assist.TextBox6.Text = My.Computer.Clipboard.GetText()
             End If
         End If
-        If My.Computer.Keyboard.CtrlKeyDown And GetAsyncKeyState(55) And Not My.Computer.Keyboard.ShiftKeyDown Then
+        If My.Computer.Keyboard.CtrlKeyDown And GetAsyncKeyState(Keys.D7) And Not My.Computer.Keyboard.ShiftKeyDown Then
             ' Slots 7 to 10 have no picture, so an image on the clipboard leaves them unchanged.
             If Clipboard.ContainsImage() = False Then
                 TextBox7.Text = My.Computer.Clipboard.GetText()
                 Copy___Assist.TextBox7.Text = My.Computer.Clipboard.GetText()
             End If
         End If
-        If My.Computer.Keyboard.CtrlKeyDown And GetAsyncKeyState(56) And Not My.Computer.Keyboard.ShiftKeyDown Then
+        If My.Computer.Keyboard.CtrlKeyDown And GetAsyncKeyState(Keys.D8) And Not My.Computer.Keyboard.ShiftKeyDown Then
             If Clipboard.ContainsImage() = False Then
                 TextBox8.Text = My.Computer.Clipboard.GetText()
                 Copy___Assist.TextBox8.Text = My.Computer.Clipboard.GetText()
             End If
         End If
-        If My.Computer.Keyboard.CtrlKeyDown And GetAsyncKeyState(57) And Not My.Computer.Keyboard.ShiftKeyDown Then
+        If My.Computer.Keyboard.CtrlKeyDown And GetAsyncKeyState(Keys.D9) And Not My.Computer.Keyboard.ShiftKeyDown Then
             If Clipboard.ContainsImage() = False Then
                 TextBox9.Text = My.Computer.Clipboard.GetText()
                 Copy___Assist.TextBox9.Text = My.Computer.Clipboard.GetText()
             End If
         End If
-        ' Key 48 is the 0 key. It fills slot 10, which is stored as Copy0 in the settings.
-        If My.Computer.Keyboard.CtrlKeyDown And GetAsyncKeyState(48) And Not My.Computer.Keyboard.ShiftKeyDown Then
+        ' The 0 key fills slot 10, which is stored as Copy0 in the settings.
+        If My.Computer.Keyboard.CtrlKeyDown And GetAsyncKeyState(Keys.D0) And Not My.Computer.Keyboard.ShiftKeyDown Then
             If Clipboard.ContainsImage() = False Then
                 TextBox10.Text = My.Computer.Clipboard.GetText()
                 Copy___Assist.TextBox10.Text = My.Computer.Clipboard.GetText()
@@ -110,82 +110,82 @@ Public Class Copy
             If My.Computer.Keyboard.ShiftKeyDown = True Then
                 ' Panel1 visibility picks the slot kind. Hidden means the ten text slots; visible
                 ' means picture slots 1 to 6. Digits 7 to 0 do nothing in the image view.
-                If GetAsyncKeyState(49) And Not Panel1.Visible Then
+                If GetAsyncKeyState(Keys.D1) And Not Panel1.Visible Then
                     If Not TextBox1.Text Is "" Then
                         My.Computer.Clipboard.SetText(TextBox1.Text)
                     End If
                 End If
-                If GetAsyncKeyState(50) And Not Panel1.Visible Then
+                If GetAsyncKeyState(Keys.D2) And Not Panel1.Visible Then
                     If Not TextBox2.Text Is "" Then
                         My.Computer.Clipboard.SetText(TextBox2.Text)
                     End If
                 End If
-                If GetAsyncKeyState(51) And Not Panel1.Visible Then
+                If GetAsyncKeyState(Keys.D3) And Not Panel1.Visible Then
                     If Not TextBox3.Text Is "" Then
                         My.Computer.Clipboard.SetText(TextBox3.Text)
                     End If
                 End If
-                If GetAsyncKeyState(52) And Not Panel1.Visible Then
+                If GetAsyncKeyState(Keys.D4) And Not Panel1.Visible Then
                     If Not TextBox4.Text Is "" Then
                         My.Computer.Clipboard.SetText(TextBox4.Text)
                     End If
                 End If
-                If GetAsyncKeyState(53) And Not Panel1.Visible Then
+                If GetAsyncKeyState(Keys.D5) And Not Panel1.Visible Then
                     If Not TextBox5.Text Is "" Then
                         My.Computer.Clipboard.SetText(TextBox5.Text)
                     End If
                 End If
-                If GetAsyncKeyState(54) And Not Panel1.Visible Then
+                If GetAsyncKeyState(Keys.D6) And Not Panel1.Visible Then
                     If Not TextBox6.Text Is "" Then
                         My.Computer.Clipboard.SetText(TextBox6.Text)
                     End If
                 End If
-                If GetAsyncKeyState(55) And Not Panel1.Visible Then
+                If GetAsyncKeyState(Keys.D7) And Not Panel1.Visible Then
                     If Not TextBox7.Text Is "" Then
                         My.Computer.Clipboard.SetText(TextBox7.Text)
                     End If
                 End If
-                If GetAsyncKeyState(56) And Not Panel1.Visible Then
+                If GetAsyncKeyState(Keys.D8) And Not Panel1.Visible Then
                     If Not TextBox8.Text Is "" Then
                         My.Computer.Clipboard.SetText(TextBox8.Text)
                     End If
                 End If
-                If GetAsyncKeyState(57) And Not Panel1.Visible Then
+                If GetAsyncKeyState(Keys.D9) And Not Panel1.Visible Then
                     If Not TextBox9.Text Is "" Then
                         My.Computer.Clipboard.SetText(TextBox9.Text)
                     End If
                 End If
-                If GetAsyncKeyState(48) And Not Panel1.Visible Then
+                If GetAsyncKeyState(Keys.D0) And Not Panel1.Visible Then
                     If Not TextBox10.Text Is "" Then
                         My.Computer.Clipboard.SetText(TextBox10.Text)
                     End If
                 End If
-                If GetAsyncKeyState(49) And Panel1.Visible Then
+                If GetAsyncKeyState(Keys.D1) And Panel1.Visible Then
                     If Not PictureBox1.Image Is Nothing Then
                         My.Computer.Clipboard.SetImage(PictureBox1.Image)
                     End If
                 End If
-                If GetAsyncKeyState(50) And Panel1.Visible Then
+                If GetAsyncKeyState(Keys.D2) And Panel1.Visible Then
                     If Not PictureBox2.Image Is Nothing Then
                         My.Computer.Clipboard.SetImage(PictureBox2.Image)
                     End If
                 End If
-                If GetAsyncKeyState(51) And Panel1.Visible Then
+                If GetAsyncKeyState(Keys.D3) And Panel1.Visible Then
                     If Not PictureBox3.Image Is Nothing Then
                         My.Computer.Clipboard.SetImage(PictureBox3.Image)
                     End If
                 End If
-                If GetAsyncKeyState(52) And Panel1.Visible Then
+                If GetAsyncKeyState(Keys.D4) And Panel1.Visible Then
                     If Not PictureBox4.Image Is Nothing Then
                         My.Computer.Clipboard.SetImage(PictureBox4.Image)
                     End If
                 End If
-                If GetAsyncKeyState(53) And Panel1.Visible Then
+                If GetAsyncKeyState(Keys.D5) And Panel1.Visible Then
                     If Not PictureBox5.Image Is Nothing Then
                         My.Computer.Clipboard.SetImage(PictureBox5.Image)
                     End If
                 End If
-                If GetAsyncKeyState(54) And Panel1.Visible Then
+                If GetAsyncKeyState(Keys.D6) And Panel1.Visible Then
                     If Not PictureBox6.Image Is Nothing Then
                         My.Computer.Clipboard.SetImage(PictureBox6.Image)
                     End If
